@@ -1,0 +1,358 @@
+Imports System.IO
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region "Load"
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Temp.dat holds one marker line while the game is open. Form_closing deletes it when the
+        ' exit is confirmed.
+        Dim stw As StreamWriter = File.CreateText("C:\Program Files\Yahtzee\Temp.dat")
+        stw.Close()
+        FileOpen(1, "C:\Program Files\Yahtzee\Temp.dat", OpenMode.Output, OpenAccess.Default)
+        PrintLine(1, "This is a temporary data file. Yahtzee is open.")
+        FileClose()
+        ' Each sound is played and stopped at once, only to check that the file exists. If either
+        ' file is missing, the menu switches to No Sound, so Roll_Click will not try to play it.
+        Try
+            My.Computer.Audio.Play("C:\Program Files\Yahtzee\Sound\dice_roll.wav")
+            My.Computer.Audio.Stop()
+        Catch ex As Exception
+            SoundToolStripMenuItem.CheckState = CheckState.Unchecked
+            JeopardyToolStripMenuItem.CheckState = CheckState.Unchecked
+            NoSoundToolStripMenuItem.CheckState = CheckState.Checked
+            MsgBox("Sound file 'C:\Program Files\Yahtzee\Sound\dice_roll.wav' not found!", MsgBoxStyle.Critical, "Error!")
+        End Try
+        Try
+            My.Computer.Audio.Play("C:\Program Files\Yahtzee\Sound\Jeopardy.wav")
+            My.Computer.Audio.Stop()
+        Catch ex As Exception
+            SoundToolStripMenuItem.CheckState = CheckState.Unchecked
+            JeopardyToolStripMenuItem.CheckState = CheckState.Unchecked
+            NoSoundToolStripMenuItem.CheckState = CheckState.Checked
+            MsgBox("Sound file 'C:\Program Files\Yahtzee\Sound\Jeopardy.wav' not found!", MsgBoxStyle.Critical, "Error!")
+        End Try
+        ' If the box is left empty, or Cancel makes InputBox return an empty string, the name
+        ' becomes "NoName".
+        namebox.Text = InputBox("Input name:" & vbNewLine & "(can be changed by clicking the 'Name' menu)", "Name")
+        If namebox.Text = "" Then namebox.Text = "NoName"
+        Try
+            Dim srr As New StreamReader("C:\Program Files\Yahtzee\Scores.txt")
+            recent.Text = srr.ReadToEnd
+            srr.Close()
+        Catch
+            MsgBox("Text file 'C:\Program Files\Yahtzee\Scores.txt' not found!", MsgBoxStyle.Critical, _
+                   "Error")
+            Dim swr As StreamWriter = File.CreateText("C:\Program Files\Yahtzee\Scores.txt")
+            swr.WriteLine("Scores:")
+            swr.Close()
+            MsgBox("File created.")
+        End Try
+        ' The clock is started last, so the time shown does not include the name and error prompts
+        ' above.
+        Timer1.Enabled = True
+    End Sub
+#End Region
+
+#Region "Events"
+    Private Sub Form_closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        ' Choosing No cancels the close, so the scores are saved and Temp.dat removed only on Yes.
+        ' Scores.txt is overwritten with the whole text box.
+        If MsgBox("Are you sure you want to exit?", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            FileOpen(1, "C:\Program Files\Yahtzee\Scores.txt", OpenMode.Output)
+            PrintLine(1, recent.Text)
+            FileClose()
+            If File.Exists("C:\Program Files\Yahtzee\Temp.dat") Then File.Delete("C:\Program Files\Yahtzee\Temp.dat")
+            e.Cancel = False
+        Else
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Second.Text + 1 converts the text to a number, so "05" becomes 6. When it goes past 59
+        ' it wraps, for example 60 becomes 0 and the minute goes up by one.
+        Second.Text = Val(Second.Text + 1)
+        If Second.Text > 59 Then
+            Second.Text = Val(Second.Text) - 60
+            Minute.Text = Val(Minute.Text) + 1
+        End If
+        ' Single digits are padded to two, so 7 is shown as "07".
+        If Val(Second.Text) < 10 And Val(Second.Text) > -1 Then Second.Text = "0" & Val(Second.Text)
+        If Val(Second.Text) < 10 Then
+            If Val(Second.Text) = -1 Then Second.Text = "-01"
+            If Val(Second.Text) = -2 Then Second.Text = "-02"
+            If Val(Second.Text) = -3 Then Second.Text = "-03"
+            If Val(Second.Text) = -4 Then Second.Text = "-04"
+            If Val(Second.Text) = -5 Then Second.Text = "-05"
+        End If
+        If Val(Minute.Text) < 10 Then Minute.Text = "0" & Val(Minute.Text)
+        ' When the minute count reaches 100, the clock stops and the display stays at 99:59.
+        If Val(Minute.Text) > 99 Then
+            Timer1.Enabled = False
+            Minute.Text = "99"
+            Second.Text = "59"
+        End If
+    End Sub
+#End Region
+
+#Region "Dice"
+    ''' <summary>
+    ''' Each image is loaded into die1 once, only to check that all seven files can be opened. A
+    ''' missing file aborts the roll before any die value, count or roll number changes. The real
+    ''' faces are assigned further down and replace this test image.
+    ''' </summary>
+    Private Sub Roll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll.Click
+        Try
+            die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
+        Catch ex As Exception
+            MsgBox("Image file 'C:\Program Files\Yahtzee\Image\dice_one.bmp' not found!", MsgBoxStyle.Critical, "Error!")
+            Exit Sub
+        End Try
+        Try
+            die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_two.bmp")
+        Catch ex As Exception
+            MsgBox("Image file 'C:\Program Files\Yahtzee\Image\dice_two.bmp' not found!", MsgBoxStyle.Critical, "Error!")
+            Exit Sub
+        End Try
+        Try
+            die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_three.bmp")
+        Catch ex As Exception
+            MsgBox("Image file 'C:\Program Files\Yahtzee\Image\dice_three.bmp' not found!", MsgBoxStyle.Critical, "Error!")
+            Exit Sub
+        End Try
+        Try
+            die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_four.bmp")
+        Catch ex As Exception
+            MsgBox("Image file 'C:\Program Files\Yahtzee\Image\dice_four.bmp' not found!", MsgBoxStyle.Critical, "Error!")
+            Exit Sub
+        End Try
+        Try
+            die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_five.bmp")
+        Catch ex As Exception
+            MsgBox("Image file 'C:\Program Files\Yahtzee\Image\dice_five.bmp' not found!", MsgBoxStyle.Critical, "Error!")
+            Exit Sub
+        End Try
+        Try
+            die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
+        Catch ex As Exception
+            MsgBox("Image file 'C:\Program Files\Yahtzee\Image\dice_six.bmp' not found!", MsgBoxStyle.Critical, "Error!")
+            Exit Sub
+        End Try
+        Try
+            die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice.bmp")
+        Catch ex As Exception
+            MsgBox("Image file 'C:\Program Files\Yahtzee\Image\dice.bmp' not found!", MsgBoxStyle.Critical, "Error!")
+            Exit Sub
+        End Try
+        Randomize()
+        rolledYet = True
+        ' Rnd() returns a value from 0 up to but not including 1, so Int(Rnd() * 6) is 0 to 5 and
+        ' the die is 1 to 6. For example, Rnd() = 0.73 gives Int(4.38) + 1 = 5. A held die keeps
+        ' its value from the previous roll.
+        If hold1.Visible = False Then a = CInt(Int(Rnd() * 6) + 1)
+        If hold2.Visible = False Then b = CInt(Int(Rnd() * 6) + 1)
+        If hold3.Visible = False Then c = CInt(Int(Rnd() * 6) + 1)
+        If hold4.Visible = False Then d = CInt(Int(Rnd() * 6) + 1)
+        If hold5.Visible = False Then f = CInt(Int(Rnd() * 6) + 1)
+        ' The face counts are rebuilt from all five values on every roll, held dice included, so
+        ' after each roll the six counts add up to five.
+        ones.Text = 0
+        twos.Text = 0
+        threes.Text = 0
+        fours.Text = 0
+        fives.Text = 0
+        sixes.Text = 0
+        Select Case a
+            Case 1
+                ones.Text = Val(ones.Text) + 1
+                die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
+            Case 2
+                twos.Text = Val(twos.Text) + 1
+                die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_two.bmp")
+            Case 3
+                threes.Text = Val(threes.Text) + 1
+                die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_three.bmp")
+            Case 4
+                fours.Text = Val(fours.Text) + 1
+                die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_four.bmp")
+            Case 5
+                fives.Text = Val(fives.Text) + 1
+                die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_five.bmp")
+            Case 6
+                sixes.Text = Val(sixes.Text) + 1
+                die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
+        End Select
+        Select Case b
+            Case 1
+                ones.Text = Val(ones.Text) + 1
+                die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
+            Case 2
+                twos.Text = Val(twos.Text) + 1
+                die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_two.bmp")
+            Case 3
+                threes.Text = Val(threes.Text) + 1
+                die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_three.bmp")
+            Case 4
+                fours.Text = Val(fours.Text) + 1
+                die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_four.bmp")
+            Case 5
+                fives.Text = Val(fives.Text) + 1
+                die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_five.bmp")
+            Case 6
+                sixes.Text = Val(sixes.Text) + 1
+                die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
+        End Select
+        Select Case c
+            Case 1
+                ones.Text = Val(ones.Text) + 1
+                die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
+            Case 2
+                twos.Text = Val(twos.Text) + 1
+                die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_two.bmp")
+            Case 3
+                threes.Text = Val(threes.Text) + 1
+                die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_three.bmp")
+            Case 4
+                fours.Text = Val(fours.Text) + 1
+                die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_four.bmp")
+            Case 5
+                fives.Text = Val(fives.Text) + 1
+                die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_five.bmp")
+            Case 6
+                sixes.Text = Val(sixes.Text) + 1
+                die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
+        End Select
+        Select Case d
+            Case 1
+                ones.Text = Val(ones.Text) + 1
+                die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
+            Case 2
+                twos.Text = Val(twos.Text) + 1
+                die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_two.bmp")
+            Case 3
+                threes.Text = Val(threes.Text) + 1
+                die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_three.bmp")
+            Case 4
+                fours.Text = Val(fours.Text) + 1
+                die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_four.bmp")
+            Case 5
+                fives.Text = Val(fives.Text) + 1
+                die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_five.bmp")
+            Case 6
+                sixes.Text = Val(sixes.Text) + 1
+                die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
+        End Select
+        Select Case f
+            Case 1
+                ones.Text = Val(ones.Text) + 1
+                die5.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
+            Case 2
+                twos.Text = Val(twos.Text) + 1
+                die5.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_two.bmp")
+            Case 3
+                threes.Text = Val(threes.Text) + 1
+                die5.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_three.bmp")
+            Case 4
+                fours.Text = Val(fours.Text) + 1
+                die5.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_four.bmp")
+            Case 5
+                fives.Text = Val(fives.Text) + 1
+                die5.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_five.bmp")
+            Case 6
+                sixes.Text = Val(sixes.Text) + 1
+                die5.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
+        End Select
+        rollnum += 1
+        ' No fourth roll is allowed. The die click handlers also stop toggling holds at this
+        ' point.
+        If rollnum = 3 Then Roll.Enabled = False
+        count.Text = rollnum
+        ' The scoring groups stay unusable until at least one roll has been made.
+        GroupBox1.Enabled = True
+        GroupBox2.Enabled = True
+        ' The bonus button is enabled only when all five values are equal and LabelY shows 50.
+        ' This line never disables it.
+        If a = b And b = c And c = d And d = f And LabelY.Text = 50 Then ButtonBonusY.Enabled = True
+        ' The roll sound plays only when the Sound menu item is checked. A file failure at load
+        ' unchecks it.
+        If SoundToolStripMenuItem.Checked Then My.Computer.Audio.Play("C:\Program Files\Yahtzee\Sound\dice_roll.wav")
+    End Sub
+
+    Private Sub die1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles die1.Click
+        ' Before the first roll a to f are still 0, which matches no Case in Roll_Click. Holding a
+        ' die then would leave it uncounted and its picture unchanged. Once the third roll is
+        ' taken, holds can no longer be toggled.
+        If rolledYet And rollnum < 3 Then
+            ' Roll_Click reads this marker's visibility as the die's hold state. A visible marker
+            ' keeps the value on the next roll.
+            If hold1.Visible = False Then
+                hold1.Visible = True
+            Else
+                hold1.Visible = False
+            End If
+        End If
+    End Sub
+
+    Private Sub die2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles die2.Click
+        If rolledYet And rollnum < 3 Then
+            If hold2.Visible = False Then
+                hold2.Visible = True
+            Else
+                hold2.Visible = False
+            End If
+        End If
+    End Sub
+
+    Private Sub die3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles die3.Click
+        If rolledYet And rollnum < 3 Then
+            If hold3.Visible = False Then
+                hold3.Visible = True
+            Else
+                hold3.Visible = False
+            End If
+        End If
+    End Sub
+
+    Private Sub die4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles die4.Click
+        If rolledYet And rollnum < 3 Then
+            If hold4.Visible = False Then
+                hold4.Visible = True
+            Else
+                hold4.Visible = False
+            End If
+        End If
+    End Sub
+
+    Private Sub die5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles die5.Click
+        If rolledYet And rollnum < 3 Then
+            If hold5.Visible = False Then
+                hold5.Visible = True
+            Else
+                hold5.Visible = False
+            End If
+        End If
+    End Sub
+#End Region
+
+    Private Sub Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Delete.Click
+        If MsgBox("This will delete the scores.", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + 
+                  MsgBoxStyle.Critical, "Delete?") = MsgBoxResult.Ok Then
+            ' The file is recreated with the header even if it did not exist. The text box is then
+            ' reloaded from it, so the box matches what is on disk.
+            If File.Exists("C:\Program Files\Yahtzee\Scores.txt") Then
+                File.Delete("C:\Program Files\Yahtzee\Scores.txt")
+                MsgBox("File deleted.")
+            End If
+            Dim stw As StreamWriter = File.CreateText("C:\Program Files\Yahtzee\Scores.txt")
+            stw.WriteLine("Scores:")
+            stw.Close()
+            MsgBox("File created.")
+            Dim srr As New StreamReader("C:\Program Files\Yahtzee\Scores.txt")
+            recent.Text = srr.ReadToEnd
+            srr.Close()
+            MsgBox("File opened.")
+        End If
+    End Sub
+
+End Class

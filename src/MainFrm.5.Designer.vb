@@ -1,0 +1,4 @@
+Partial Class MainFrm
+    Inherits System.Windows.Forms.Form
+
+End Class
