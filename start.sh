@@ -1,0 +1,9 @@
+#!/bin/sh
+# Builds and starts a game: ./start.sh starts the Dutch game (src/, MainFrm).
+# It runs on the user's display, or on an Xvfb display when there is none.
+set -e
+cd "$(dirname "$0")"
+project=${1:-src}
+dotnet build "$project"
+cd "$project/bin/Debug/net48"
+if [ -n "$DISPLAY" ]; then exec mono Yahtzee.exe; else exec xvfb-run -a mono Yahtzee.exe; fi
