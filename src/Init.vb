@@ -446,6 +446,7 @@ Module Init
         LeegNoteerVelden()
         NumberOfRounds = CInt(My.Settings.NumberOfRounds)
         AantalKeerGegooid = 0
+        Speelronde = 1
         CurrentPlayer = 0
         aSpelTotaal = 0
         bSpelTotaal = 0

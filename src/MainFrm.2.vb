@@ -23,8 +23,12 @@ Partial Public Class MainFrm
         Settings.ShowDialog()
     End Sub
 
-    Private Sub MainFrm_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub MainFrm_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         My.Settings.Save()
+    End Sub
+
+    Private Sub ExitGameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitGameToolStripMenuItem.Click
+        Close()
     End Sub
 
     Private Sub HighScoresToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HighScoresToolStripMenuItem1.Click

@@ -166,7 +166,7 @@ Partial Public Class MainFrm
 
     End Sub
 
-    Private Sub MainFrm_Load(sender As Object, e As EventArgs)
+    Private Sub MainFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' One player gets a narrower window, and the solo score boxes are moved left to fit it.
         If My.Settings.NumberOfPlayers = 1 Then

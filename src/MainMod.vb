@@ -352,12 +352,12 @@ Module MainMod
                 MainFrm.die5.AllowDrop = False
         End Select
 
+        ' MouseIsDown is cleared before the drag, so one press starts at most one drag, also when
+        ' the drag loop passes further mouse moves to this handler (as Mono's does).
         If MouseIsDown = True Then
+            MouseIsDown = False
             sender.DoDragDrop(sender, DragDropEffects.Copy)
         End If
-
-        ' MouseIsDown is cleared after the drag, so one press starts at most one drag.
-        MouseIsDown = False
     End Sub
 
     Public Sub DoMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
