@@ -335,6 +335,154 @@ Partial Public Class Form1
     End Sub
 #End Region
 
+#Region "Score"
+    ''' <summary>
+    ''' The sum of all five dice, from the counts Roll_Click leaves, as the tooltips compute it.
+    ''' </summary>
+    Private Function DiceSum() As Integer
+        Return Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)
+    End Function
+
+    ''' <summary>
+    ''' True when a face shows at least (or, with exactly, exactly) that many times.
+    ''' </summary>
+    Private Function HasCount(ByVal least As Integer, Optional ByVal exactly As Boolean = False) As Boolean
+        For Each face As Label In New Label() {ones, twos, threes, fours, fives, sixes}
+            If Val(face.Text) = least Or (Not exactly And Val(face.Text) > least) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Five of a kind whose upper button is already used scores in 4 of a Kind, Full House and the
+    ''' straights, as their tooltips show.
+    ''' </summary>
+    Private Function Joker() As Boolean
+        Return a = b And b = c And c = d And d = f And a >= 1 And a <= 6 AndAlso GroupBox1.Controls("Button" & a).Enabled = False
+    End Function
+
+    ''' <summary>
+    ''' The 13 category buttons; the game is over when all are used.
+    ''' </summary>
+    Private Function Categories() As Button()
+        Return New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button3K, Button4K, ButtonFull, ButtonSm, ButtonLg, ButtonY, ButtonCh}
+    End Function
+
+    ''' <summary>
+    ''' Ends the turn: no roll taken, no die held, Roll enabled and the scoring groups disabled
+    ''' until the next roll.
+    ''' </summary>
+    Private Sub EndTurn()
+        rollnum = 0
+        rolledYet = False
+        count.Text = ""
+        hold1.Visible = False
+        hold2.Visible = False
+        hold3.Visible = False
+        hold4.Visible = False
+        hold5.Visible = False
+        Roll.Enabled = True
+        GroupBox1.Enabled = False
+        GroupBox2.Enabled = False
+        ButtonBonusY.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Writes the points into the label, disables the button, updates the totals and ends the turn.
+    ''' Once all 13 category buttons are used the game is over and its line goes to the scores box.
+    ''' </summary>
+    Private Sub Score(ByVal button As Button, ByVal label As Label, ByVal points As Integer)
+        label.Text = points
+        button.Enabled = False
+        LabelSub.Text = Val(Label1.Text) + Val(Label2.Text) + Val(Label3.Text) + Val(Label4.Text) + Val(Label5.Text) + Val(Label6.Text)
+        If Val(LabelSub.Text) >= 63 Then Label35.Text = 35
+        TOPSCORE.Text = Val(LabelSub.Text) + Val(Label35.Text)
+        BOTTOMSCORE.Text = Val(Label3K.Text) + Val(Label4K.Text) + Val(LabelFull.Text) + Val(LabelSm.Text) + Val(LabelLg.Text) + Val(LabelY.Text) + Val(LabelBonusY.Text) + Val(LabelCh.Text)
+        TotalTop.Text = TOPSCORE.Text
+        TotalBottom.Text = BOTTOMSCORE.Text
+        GrandTotal.Text = Val(TOPSCORE.Text) + Val(BOTTOMSCORE.Text)
+        ' Read before EndTurn disables the groups, which makes every button in them read disabled.
+        Dim gameOver As Boolean = Not Categories().Any(Function(category) category.Enabled)
+        EndTurn()
+        If Not gameOver Then Exit Sub
+        Timer1.Enabled = False
+        recent.Text = recent.Text & vbNewLine & namebox.Text & ": " & GrandTotal.Text & " (" & Minute.Text & ":" & Second.Text & ")"
+    End Sub
+
+    Private Sub Upper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click
+        ' Button1 to Button6 score their face: the count of that face times the face.
+        Dim face As Integer = Val(Mid(sender.Name, 7))
+        Dim faceCount() As Label = {ones, twos, threes, fours, fives, sixes}
+        Score(sender, GroupBox1.Controls("Label" & face), Val(faceCount(face - 1).Text) * face)
+    End Sub
+
+    Private Sub Button3K_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3K.Click
+        If HasCount(3) Then Score(Button3K, Label3K, DiceSum()) Else Score(Button3K, Label3K, 0)
+    End Sub
+
+    Private Sub Button4K_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4K.Click
+        If HasCount(4) Or Joker() Then Score(Button4K, Label4K, DiceSum()) Else Score(Button4K, Label4K, 0)
+    End Sub
+
+    Private Sub ButtonFull_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFull.Click
+        If (HasCount(3, True) And HasCount(2, True)) Or Joker() Then Score(ButtonFull, LabelFull, 25) Else Score(ButtonFull, LabelFull, 0)
+    End Sub
+
+    Private Sub ButtonSm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSm.Click
+        ' The runs 1-4, 2-5 and 3-6 all hold a 3 and a 4.
+        If (Val(threes.Text) >= 1 And Val(fours.Text) >= 1 And ((Val(ones.Text) >= 1 And Val(twos.Text) >= 1) Or (Val(twos.Text) >= 1 And Val(fives.Text) >= 1) Or (Val(fives.Text) >= 1 And Val(sixes.Text) >= 1))) Or Joker() Then
+            Score(ButtonSm, LabelSm, 30)
+        Else
+            Score(ButtonSm, LabelSm, 0)
+        End If
+    End Sub
+
+    Private Sub ButtonLg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLg.Click
+        If (Val(twos.Text) = 1 And Val(threes.Text) = 1 And Val(fours.Text) = 1 And Val(fives.Text) = 1 And (Val(ones.Text) = 1 Or Val(sixes.Text) = 1)) Or Joker() Then
+            Score(ButtonLg, LabelLg, 40)
+        Else
+            Score(ButtonLg, LabelLg, 0)
+        End If
+    End Sub
+
+    Private Sub ButtonY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonY.Click
+        If a = b And b = c And c = d And d = f Then Score(ButtonY, LabelY, 50) Else Score(ButtonY, LabelY, 0)
+    End Sub
+
+    Private Sub ButtonBonusY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBonusY.Click
+        Score(ButtonBonusY, LabelBonusY, Val(LabelBonusY.Text) + 100)
+    End Sub
+
+    Private Sub ButtonCh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCh.Click
+        Score(ButtonCh, LabelCh, DiceSum())
+    End Sub
+#End Region
+
+#Region "Menu"
+    Private Sub ResetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToolStripMenuItem.Click
+        For Each scoreLabel As Label In New Label() {Label1, Label2, Label3, Label4, Label5, Label6, LabelSub, Label35, TOPSCORE, Label3K, Label4K, LabelFull, LabelSm, LabelLg, LabelY, LabelBonusY, LabelCh, BOTTOMSCORE, TotalTop, TotalBottom, GrandTotal, ones, twos, threes, fours, fives, sixes}
+            scoreLabel.Text = "0"
+        Next
+        For Each category As Button In Categories()
+            category.Enabled = True
+        Next
+        a = 0
+        b = 0
+        c = 0
+        d = 0
+        f = 0
+        EndTurn()
+        Minute.Text = "00"
+        Second.Text = "00"
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub QuitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitToolStripMenuItem.Click, Button7.Click
+        ' Form_closing asks before the window closes.
+        Close()
+    End Sub
+#End Region
+
     Private Sub Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Delete.Click
         If MsgBox("This will delete the scores.", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + 
                   MsgBoxStyle.Critical, "Delete?") = MsgBoxResult.Ok Then

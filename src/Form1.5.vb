@@ -3,6 +3,36 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Aces to Sixes pay the count of their face times the face, e.g. three 4s give 12.
+    ''' </summary>
+    Private Sub Upper_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover, Button2.MouseHover, Button3.MouseHover, Button4.MouseHover, Button5.MouseHover, Button6.MouseHover
+        Dim ToolTipButUpper As New System.Windows.Forms.ToolTip
+        Dim face As Integer = Val(Mid(sender.Name, 7))
+        Dim faceCount() As Label = {ones, twos, threes, fours, fives, sixes}
+        ToolTipButUpper.AutoPopDelay = 5000
+        ToolTipButUpper.InitialDelay = 200
+        ToolTipButUpper.ReshowDelay = 200
+        ToolTipButUpper.SetToolTip(sender, (Val(faceCount(face - 1).Text) * face).ToString)
+        ToolTipButUpper.ToolTipTitle = "Score - " & sender.Text
+    End Sub
+
+    ''' <summary>
+    ''' Three of a kind pays the total of all five dice when a face shows at least three times.
+    ''' </summary>
+    Private Sub Button3K_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3K.MouseHover
+        Dim ToolTipBut3K As New System.Windows.Forms.ToolTip
+        ToolTipBut3K.AutoPopDelay = 5000
+        ToolTipBut3K.InitialDelay = 200
+        ToolTipBut3K.ReshowDelay = 200
+        If Val(ones.Text) > 2 Or Val(twos.Text) > 2 Or Val(threes.Text) > 2 Or Val(fours.Text) > 2 Or Val(fives.Text) > 2 Or Val(sixes.Text) > 2 Then
+            ToolTipBut3K.SetToolTip(Button3K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
+        Else
+            ToolTipBut3K.SetToolTip(Button3K, 0.ToString)
+        End If
+        ToolTipBut3K.ToolTipTitle = "Score - Three of a Kind"
+    End Sub
+
+    ''' <summary>
     ''' Four of a kind pays the total of all five dice, so the sum weights each face's count by its
     ''' face value. For counts 0,0,4,0,1,0 that is 4*3 + 1*5 = 17. A count above 3 means at least
     ''' four of that face.

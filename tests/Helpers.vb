@@ -16,4 +16,24 @@ Module Helpers
     Sub Click(target As Object)
         Raise(target, "OnClick")
     End Sub
+
+    ''' <summary>
+    ''' Answers the next modal dialog (an InputBox or a MsgBox) as a user would: types the text, if
+    ''' it has a text box, and clicks its first button.
+    ''' </summary>
+    Sub AnswerNextDialog(Optional text As String = "")
+        Dim timer As New Timer With {.Interval = 50, .Enabled = True}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms
+                    If Not dialog.Modal Then Continue For
+                    timer.Dispose()
+                    For Each box In dialog.Controls.OfType(Of TextBox)()
+                        box.Text = text
+                    Next
+                    dialog.Controls.OfType(Of Button)().OrderBy(Function(b) b.TabIndex).First().PerformClick()
+                    Return
+                Next
+            End Sub
+    End Sub
 End Module
