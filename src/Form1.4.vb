@@ -481,9 +481,83 @@ Partial Public Class Form1
         ' Form_closing asks before the window closes.
         Close()
     End Sub
+
+    Private Sub ChangeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeToolStripMenuItem.Click
+        ' As at load, an empty answer or Cancel gives "NoName".
+        namebox.Text = InputBox("Input name:", "Name")
+        If namebox.Text = "" Then namebox.Text = "NoName"
+    End Sub
+
+    ''' <summary>
+    ''' The presets set the name to their own text. Scott, Jeff and Margo (and their ...1 twins) are
+    ''' the older names of the Player 1 to 3 and Sam, Jordan and Morgan items.
+    ''' </summary>
+    Private Sub Preset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FenmenixToolStripMenuItem.Click, ScottToolStripMenuItem.Click, ElsavexToolStripMenuItem.Click, JeffToolStripMenuItem.Click, DorranorToolStripMenuItem.Click, MargoToolStripMenuItem.Click, Player4ToolStripMenuItem.Click, FenmenixToolStripMenuItem1.Click, ScottToolStripMenuItem1.Click, ElsavexToolStripMenuItem1.Click, JeffToolStripMenuItem1.Click, DorranorToolStripMenuItem1.Click, MargoToolStripMenuItem1.Click, ToolStripMenuItem4.Click
+        namebox.Text = sender.Text.Replace("&", "")
+    End Sub
+
+    ''' <summary>
+    ''' Jeopardy, Dice Roll and No Sound are one choice. Jeopardy loops until another choice; Dice
+    ''' Roll is the sound Roll_Click plays.
+    ''' </summary>
+    Private Sub Sound_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JeopardyToolStripMenuItem.Click, SoundToolStripMenuItem.Click, NoSoundToolStripMenuItem.Click
+        JeopardyToolStripMenuItem.Checked = sender Is JeopardyToolStripMenuItem
+        SoundToolStripMenuItem.Checked = sender Is SoundToolStripMenuItem
+        NoSoundToolStripMenuItem.Checked = sender Is NoSoundToolStripMenuItem
+        My.Computer.Audio.Stop()
+        If JeopardyToolStripMenuItem.Checked Then My.Computer.Audio.Play("C:\Program Files\Yahtzee\Sound\Jeopardy.wav", AudioPlayMode.BackgroundLoop)
+    End Sub
+
+    Private Sub AlwaysOnTopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlwaysOnTopToolStripMenuItem.Click
+        AlwaysOnTopToolStripMenuItem.Checked = Not AlwaysOnTopToolStripMenuItem.Checked
+        TopMost = AlwaysOnTopToolStripMenuItem.Checked
+    End Sub
+
+    Private Sub SaveScoreFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveScoreFileToolStripMenuItem.Click
+        FileOpen(1, "C:\Program Files\Yahtzee\Scores.txt", OpenMode.Output)
+        PrintLine(1, recent.Text)
+        FileClose()
+    End Sub
+
+    ''' <summary>
+    ''' Show Clock and Show Timer open their window and check themselves; clicked again they close
+    ''' it, and the window's closing unchecks them.
+    ''' </summary>
+    Private Sub ShowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowToolStripMenuItem.Click
+        If ShowToolStripMenuItem.Checked Then
+            Form2.Close()
+        Else
+            Form2.Show()
+            ShowToolStripMenuItem.Checked = True
+        End If
+    End Sub
+
+    Private Sub ShowTimerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowTimerToolStripMenuItem.Click
+        If ShowTimerToolStripMenuItem.Checked Then
+            Form3.Close()
+        Else
+            Form3.Show()
+            ShowTimerToolStripMenuItem.Checked = True
+        End If
+    End Sub
+
+    Private Sub TextEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextEditorToolStripMenuItem.Click
+        Form4.Show()
+    End Sub
+
+    Private Sub ImageBrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImageBrowserToolStripMenuItem.Click
+        Form5.Show()
+    End Sub
+
+    Private Sub LockAllMenusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockAllMenusToolStripMenuItem.Click
+        LockAllMenusToolStripMenuItem.Checked = Not LockAllMenusToolStripMenuItem.Checked
+        MenuToolStripMenuItem.Enabled = Not LockAllMenusToolStripMenuItem.Checked
+        NameToolStripMenuItem.Enabled = Not LockAllMenusToolStripMenuItem.Checked
+        OtherApplicationsToolStripMenuItem.Enabled = Not LockAllMenusToolStripMenuItem.Checked
+    End Sub
 #End Region
 
-    Private Sub Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Delete.Click
+    Private Sub Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Delete.Click, DeleteScoreFileToolStripMenuItem.Click
         If MsgBox("This will delete the scores.", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + 
                   MsgBoxStyle.Critical, "Delete?") = MsgBoxResult.Ok Then
             ' The file is recreated with the header even if it did not exist. The text box is then

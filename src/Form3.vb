@@ -66,7 +66,7 @@ Public Class Form3
     ''' Enter and Esc also land here, since Button3 is the accept and cancel button.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Form1.ShowToolStripMenuItem.CheckState = CheckState.Unchecked
+        Form1.ShowTimerToolStripMenuItem.CheckState = CheckState.Unchecked
         Hide()
     End Sub
 

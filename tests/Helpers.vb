@@ -18,16 +18,17 @@ Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal dialog (an InputBox or a MsgBox) as a user would: types the text, if
+    ''' Answers the next modal dialogs (an InputBox or a MsgBox) as a user would: types the text, if
     ''' it has a text box, and clicks its first button.
     ''' </summary>
-    Sub AnswerNextDialog(Optional text As String = "")
+    Sub AnswerNextDialog(Optional text As String = "", Optional dialogs As Integer = 1)
         Dim timer As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler timer.Tick,
             Sub()
                 For Each dialog As Form In Application.OpenForms
-                    If Not dialog.Modal Then Continue For
-                    timer.Dispose()
+                    If Not dialog.Modal OrElse Not dialog.Visible Then Continue For
+                    dialogs -= 1
+                    If dialogs = 0 Then timer.Dispose()
                     For Each box In dialog.Controls.OfType(Of TextBox)()
                         box.Text = text
                     Next
