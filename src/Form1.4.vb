@@ -409,11 +409,17 @@ Partial Public Class Form1
         recent.Text = recent.Text & vbNewLine & namebox.Text & ": " & GrandTotal.Text & " (" & Minute.Text & ":" & Second.Text & ")"
     End Sub
 
-    Private Sub Upper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click
-        ' Button1 to Button6 score their face: the count of that face times the face.
-        Dim face As Integer = Val(Mid(sender.Name, 7))
+    ''' <summary>
+    ''' Button1 to Button6 score their face: the count of that face times the face.
+    ''' </summary>
+    Private Function UpperPoints(ByVal button As Button) As Integer
+        Dim face As Integer = Val(Mid(button.Name, 7))
         Dim faceCount() As Label = {ones, twos, threes, fours, fives, sixes}
-        Score(sender, GroupBox1.Controls("Label" & face), Val(faceCount(face - 1).Text) * face)
+        Return Val(faceCount(face - 1).Text) * face
+    End Function
+
+    Private Sub Upper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click
+        Score(sender, GroupBox1.Controls("Label" & Mid(sender.Name, 7)), UpperPoints(sender))
     End Sub
 
     Private Sub Button3K_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3K.Click

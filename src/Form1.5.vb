@@ -7,12 +7,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Upper_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover, Button2.MouseHover, Button3.MouseHover, Button4.MouseHover, Button5.MouseHover, Button6.MouseHover
         Dim ToolTipButUpper As New System.Windows.Forms.ToolTip
-        Dim face As Integer = Val(Mid(sender.Name, 7))
-        Dim faceCount() As Label = {ones, twos, threes, fours, fives, sixes}
         ToolTipButUpper.AutoPopDelay = 5000
         ToolTipButUpper.InitialDelay = 200
         ToolTipButUpper.ReshowDelay = 200
-        ToolTipButUpper.SetToolTip(sender, (Val(faceCount(face - 1).Text) * face).ToString)
+        ToolTipButUpper.SetToolTip(sender, UpperPoints(sender).ToString)
         ToolTipButUpper.ToolTipTitle = "Score - " & sender.Text
     End Sub
 
@@ -24,8 +22,8 @@ Partial Public Class Form1
         ToolTipBut3K.AutoPopDelay = 5000
         ToolTipBut3K.InitialDelay = 200
         ToolTipBut3K.ReshowDelay = 200
-        If Val(ones.Text) > 2 Or Val(twos.Text) > 2 Or Val(threes.Text) > 2 Or Val(fours.Text) > 2 Or Val(fives.Text) > 2 Or Val(sixes.Text) > 2 Then
-            ToolTipBut3K.SetToolTip(Button3K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
+        If HasCount(3) Then
+            ToolTipBut3K.SetToolTip(Button3K, DiceSum().ToString)
         Else
             ToolTipBut3K.SetToolTip(Button3K, 0.ToString)
         End If
