@@ -3,8 +3,8 @@ Public Class ChoosePlayers
     Private Sub ChoosePlayers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txt_speler1.Text = My.Settings.Player1
         txt_speler2.Text = My.Settings.Player2
-        ' De tweede naam is alleen te wijzigen in een spel met twee spelers.
-        txt_speler2.Enabled = (NumberOfPlayers = 2)
+        ' De tweede naam is alleen te wijzigen als het volgende spel twee spelers heeft.
+        txt_speler2.Enabled = (My.Settings.NumberOfPlayers = 2)
         txt_speler1.Select()
     End Sub
 

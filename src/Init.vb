@@ -434,6 +434,7 @@ Module Init
             Application.DoEvents()
             MainFrm.Show()
         End If
+        NumberOfPlayers = CInt(My.Settings.NumberOfPlayers)
 
         ' Every TextBox directly on the form is emptied first. The names are filled in after it so
         ' the clear cannot wipe them.
@@ -445,6 +446,7 @@ Module Init
         InitieerDice()
         LeegNoteerVelden()
         NumberOfRounds = CInt(My.Settings.NumberOfRounds)
+        SetTxtBackColor()
         AantalKeerGegooid = 0
         Speelronde = 1
         CurrentPlayer = 0

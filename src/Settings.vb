@@ -15,37 +15,38 @@ Public Class Settings
     End Sub
 
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
+        Dim players As Integer
         If rb_duo.Checked = True Then
-            Init.NumberOfPlayers = 2
+            players = 2
         Else
-            Init.NumberOfPlayers = 1
+            players = 1
         End If
-        ' While a game runs, only the stored settings change, and Init.NumberOfRounds keeps the
-        ' running game's value.
+        ' While a game runs, only the stored settings change, and Init.NumberOfPlayers and
+        ' Init.NumberOfRounds keep the running game's values.
         If Init.GameStage = "Running" Then
             MsgBox("De instellingen gelden vanaf het volgende spel.")
-            My.Settings.NumberOfPlayers = Init.NumberOfPlayers
+            My.Settings.NumberOfPlayers = players
             My.Settings.NumberOfRounds = cmb_n_rondes.Text
         Else
             Init.NumberOfRounds = cmb_n_rondes.Text
             My.Settings.NumberOfRounds = cmb_n_rondes.Text
-            ' The saved count still holds the previous choice here, so it shows the main window's
-            ' current layout; compare it before overwriting it.
-            If Init.NumberOfPlayers = 1 And My.Settings.NumberOfPlayers = 2 Then
-                My.Settings.NumberOfPlayers = 1
+            ' Init.NumberOfPlayers still holds the count the main window is laid out for; compare
+            ' it before overwriting it.
+            If players = 1 And Init.NumberOfPlayers = 2 Then
                 MainFrm.Hide()
                 MainFrm.Width = 915
                 Init.MoveSoloTxtsNaarLinks()
                 Application.DoEvents()
                 MainFrm.Show()
-            ElseIf Init.NumberOfPlayers = 2 And My.Settings.NumberOfPlayers = 1 Then
-                My.Settings.NumberOfPlayers = 2
+            ElseIf players = 2 And Init.NumberOfPlayers = 1 Then
                 MainFrm.Width = 1398
                 MainFrm.Hide()
                 Init.MoveSoloTxtsNaarRechts()
                 Application.DoEvents()
                 MainFrm.Show()
             End If
+            Init.NumberOfPlayers = players
+            My.Settings.NumberOfPlayers = players
         End If
         My.Settings.Save()
         Close()

@@ -18,6 +18,15 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Sub AboutShowsTheProgramsTitleAndVersion()
+        AnswerNextDialog()
+        Click(MyProject.Forms.MainFrm.AboutAgonTheQueensGuardsToolStripMenuItem)
+        Dim about = MyProject.Forms.frmAbout
+        Assert.Equal("Yahtzee", about.LabelTitle.Text)
+        Assert.Equal("Versie 1.0.0.0", about.LabelVersion.Text)
+    End Sub
+
+    <Fact>
     Sub HighScoresZeroButtonsClearTheirScoreAndHolder()
         MySettings.Default.MaxRondeScore = "120"
         MySettings.Default.MaxRondeScorePlayer = "Ann"
@@ -40,6 +49,8 @@ Public Class DialogTests
         Init.GameStage = "Idle"
         MySettings.Default.NumberOfPlayers = "1"
         MySettings.Default.NumberOfRounds = "6"
+        Init.NumberOfPlayers = 1
+        MyProject.Forms.MainFrm.Show()
         Dim f = MyProject.Forms.Settings
         f.rb_duo.Checked = True
         f.cmb_n_rondes.Text = "3"

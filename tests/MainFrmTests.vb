@@ -8,9 +8,9 @@ Public Class MainFrmTests
 
     ''' <summary>Starts a game as New Game does once ChoosePlayers' OK has stored the names.</summary>
     Private Sub NewGame(players As Integer, Optional rounds As Integer = 2)
+        Main.Show()
         MySettings.Default.NumberOfPlayers = players.ToString
         MySettings.Default.NumberOfRounds = rounds.ToString
-        Init.NumberOfPlayers = players
         Dim choose = MyProject.Forms.ChoosePlayers
         choose.txt_speler1.Text = "Ann"
         choose.txt_speler2.Text = "Bob"
@@ -182,6 +182,32 @@ Public Class MainFrmTests
             Main.Controls("txt_1b_" & Right("0" & row, 2)).Text = "0"
         Next
         Assert.True(Init.RondeIsKlaar())
+    End Sub
+
+    <Fact>
+    Sub SettingsSavedDuringAGameApplyFromTheNextGame()
+        NewGame(1, rounds:=6)
+        Dim settings = MyProject.Forms.Settings
+        settings.rb_duo.Checked = True
+        settings.cmb_n_rondes.Text = "1"
+        AnswerNextDialog()
+        Click(settings.btn_save)
+        SetAside(1, 4)
+        Choose("13-Chance")
+        Click(Main.pb_noteer)
+        Assert.Equal(0, Init.CurrentPlayer)
+        Assert.Equal(915, Main.Width)
+
+        Click(Main.StopGame)
+        AnswerNextDialog("Ann")
+        Click(Main.NewGameToolStripMenuItem)
+        Assert.True(MyProject.Forms.ChoosePlayers.txt_speler2.Enabled)
+        Assert.Equal(2, Init.NumberOfPlayers)
+        Assert.Equal(1398, Main.Width)
+        Assert.Equal("Ronde 1 van 1", Main.status.Text)
+        Assert.Equal(Color.FromArgb(240, 240, 240), Main.txt_1a_13.BackColor)
+        Assert.Equal(Color.Gray, Main.txt_2a_01.BackColor)
+        Assert.Equal(Color.Gray, Main.txt_6a_13.BackColor)
     End Sub
 
     <Fact>
