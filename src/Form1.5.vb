@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' Aces to Sixes pay the count of their face times the face, e.g. three 4s give 12.
     ''' </summary>
     Private Sub Upper_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover, Button2.MouseHover, Button3.MouseHover, Button4.MouseHover, Button5.MouseHover, Button6.MouseHover
-        Dim ToolTipButUpper As New System.Windows.Forms.ToolTip
+        Static ToolTipButUpper As New System.Windows.Forms.ToolTip
         ToolTipButUpper.AutoPopDelay = 5000
         ToolTipButUpper.InitialDelay = 200
         ToolTipButUpper.ReshowDelay = 200
@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' Three of a kind pays the total of all five dice when a face shows at least three times.
     ''' </summary>
     Private Sub Button3K_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3K.MouseHover
-        Dim ToolTipBut3K As New System.Windows.Forms.ToolTip
+        Static ToolTipBut3K As New System.Windows.Forms.ToolTip
         ToolTipBut3K.AutoPopDelay = 5000
         ToolTipBut3K.InitialDelay = 200
         ToolTipBut3K.ReshowDelay = 200
@@ -36,8 +36,8 @@ Partial Public Class Form1
     ''' four of that face.
     ''' </summary>
     Private Sub Button4K_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4K.MouseHover
-        ' A new ToolTip is built on every hover, so the delays and title must be set each time.
-        Dim ToolTipBut4K As New System.Windows.Forms.ToolTip
+        ' Static keeps one ToolTip for every hover, so the tips do not pile up on the button.
+        Static ToolTipBut4K As New System.Windows.Forms.ToolTip
         If Val(ones.Text) > 3 Or Val(twos.Text) > 3 Or Val(threes.Text) > 3 Or Val(fours.Text) > 3 Or Val(fives.Text) > 3 Or Val(sixes.Text) > 3 Then
             ' The tip stays up 5000 ms and appears or reappears after 200 ms; every handler uses
             ' the same values.
@@ -82,9 +82,10 @@ Partial Public Class Form1
     ''' twice.
     ''' </summary>
     Private Sub ButtonFull_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonFull.MouseHover
-        Dim ToolTipButFull As New System.Windows.Forms.ToolTip
-        ' Only the first face with a count of 3 is examined. If no other face has a count of 2, no
-        ' text is set, and the all-equal check in the Else branch is never reached.
+        Static ToolTipButFull As New System.Windows.Forms.ToolTip
+        ' Only the first face with a count of 3 is examined. If no other face has a count of 2, the
+        ' zero set first stays, and the all-equal check in the Else branch is never reached.
+        ToolTipButFull.SetToolTip(ButtonFull, 0)
         If Val(ones.Text) = 3 Then
             If Val(twos.Text) = 2 Or Val(threes.Text) = 2 Or Val(fours.Text) = 2 Or Val(fives.Text) = 2 Or Val(sixes.Text) = 2 Then
                 ToolTipButFull.AutoPopDelay = 5000
@@ -158,7 +159,7 @@ Partial Public Class Form1
     ''' any face are allowed.
     ''' </summary>
     Private Sub ButtonSm_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonSm.MouseHover
-        Dim ToolTipButSm As New System.Windows.Forms.ToolTip
+        Static ToolTipButSm As New System.Windows.Forms.ToolTip
         If Val(ones.Text) >= 1 And Val(twos.Text) >= 1 And Val(threes.Text) >= 1 And Val(fours.Text) >= 1 Then
             ToolTipButSm.AutoPopDelay = 5000
             ToolTipButSm.InitialDelay = 200
@@ -206,7 +207,7 @@ Partial Public Class Form1
     ''' for 40 points.
     ''' </summary>
     Private Sub ButtonLg_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonLg.MouseHover
-        Dim ToolTipButLg As New System.Windows.Forms.ToolTip
+        Static ToolTipButLg As New System.Windows.Forms.ToolTip
         ' The label text is compared with an integer, so the text is converted to a number under
         ' Option Strict off; a label reading "1.0" also matches.
         If ones.Text = 1 And twos.Text = 1 And threes.Text = 1 And fours.Text = 1 And fives.Text = 1 Then
@@ -250,7 +251,7 @@ Partial Public Class Form1
     ''' This pays 50 whenever a, b, c, d and f are equal, regardless of any button state.
     ''' </summary>
     Private Sub ButtonY_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonY.MouseHover
-        Dim ToolTipButY As New System.Windows.Forms.ToolTip
+        Static ToolTipButY As New System.Windows.Forms.ToolTip
         If a = b And b = c And c = d And d = f Then
             ToolTipButY.AutoPopDelay = 5000
             ToolTipButY.InitialDelay = 200
@@ -267,10 +268,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The 100 is shown only when a, b, c, d and f are equal and LabelY reads 50. In every other
-    ''' case no text is set, so only the title remains.
+    ''' case no text is set, so the tip keeps the text of an earlier hover, if any.
     ''' </summary>
     Private Sub ButtonBonusY_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonBonusY.MouseHover
-        Dim ToolTipButBonusY As New System.Windows.Forms.ToolTip
+        Static ToolTipButBonusY As New System.Windows.Forms.ToolTip
         If a = b And b = c And c = d And d = f Then
             ' The text is converted to a number for this comparison under Option Strict off.
             If LabelY.Text = 50 Then
@@ -288,7 +289,7 @@ Partial Public Class Form1
     ''' example, counts 1,1,1,1,1,0 give 1+2+3+4+5 = 15.
     ''' </summary>
     Private Sub ButtonCh_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCh.MouseHover
-        Dim ToolTipButCh As New System.Windows.Forms.ToolTip
+        Static ToolTipButCh As New System.Windows.Forms.ToolTip
         ToolTipButCh.AutoPopDelay = 5000
         ToolTipButCh.InitialDelay = 200
         ToolTipButCh.ReshowDelay = 200
@@ -300,7 +301,7 @@ Partial Public Class Form1
     ''' The roll button's tooltip is fixed text and does not depend on the dice.
     ''' </summary>
     Private Sub Roll_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll.MouseHover
-        Dim ToolTipRoll As New System.Windows.Forms.ToolTip()
+        Static ToolTipRoll As New System.Windows.Forms.ToolTip()
         ToolTipRoll.AutoPopDelay = 5000
         ToolTipRoll.InitialDelay = 200
         ToolTipRoll.ReshowDelay = 200

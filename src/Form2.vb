@@ -2,15 +2,16 @@ Public Class Form2
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        ' Populate output boxes
-        Hour.Text = DateTime.Now.Hour
-        Minute.Text = DateTime.Now.Minute
-        Second.Text = DateTime.Now.Second
-        Month.Text = DateTime.Now.Month
-        Day.Text = DateTime.Now.Day
-        Year.Text = DateTime.Now.Year
+        ' Populate output boxes, all from one reading of the clock so that they agree
+        Dim moment As DateTime = DateTime.Now
+        Hour.Text = moment.Hour
+        Minute.Text = moment.Minute
+        Second.Text = moment.Second
+        Month.Text = moment.Month
+        Day.Text = moment.Day
+        Year.Text = moment.Year
         ' The weekday checks below rely on this giving the enum's number, with Sunday as 0.
-        Weekday.Text = DateTime.Now.DayOfWeek
+        Weekday.Text = moment.DayOfWeek
 
         ' Data formating
         If Hour.Text > 11 Then

@@ -16,6 +16,8 @@ Public Class HighScores
     Private Sub btn_zero1_Click(sender As Object, e As EventArgs) Handles btn_zero1.Click
         My.Settings.MaxRondeScore = "0"
         My.Settings.MaxRondeScorePlayer = ""
+        txt_ronde_score.Text = My.Settings.MaxRondeScore
+        txt_ronde_speler.Text = My.Settings.MaxRondeScorePlayer
         ' Saved at once, so the reset persists without waiting for a later settings save.
         My.Settings.Save()
     End Sub
@@ -23,6 +25,8 @@ Public Class HighScores
     Private Sub btn_zero2_Click(sender As Object, e As EventArgs) Handles btn_zero2.Click
         My.Settings.MaxScore = "0"
         My.Settings.MaxScorePlayer = ""
+        txt_game_score.Text = My.Settings.MaxScore
+        txt_game_speler.Text = My.Settings.MaxScorePlayer
         My.Settings.Save()
     End Sub
 End Class

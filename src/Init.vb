@@ -215,7 +215,7 @@ Module Init
                 If foundIt = False Then Msg = "Er zijn geen Zessen apart gezet."
 
             Case 7 'Three of a kind
-                ' Accepts the line when some value occurs three or four times among the set-aside
+                ' Accepts the line when some value occurs three or more times among the set-aside
                 ' dice. With fewer than three dice set aside the counts cannot match.
                 If SpelerKeuze.Length >= 3 Then
 
@@ -223,7 +223,7 @@ Module Init
                         foundIt = True
                         Exit Select
                     End If
-                    If CountNumber(1) = 4 Or CountNumber(2) = 4 Or CountNumber(3) = 4 Or CountNumber(4) = 4 Or CountNumber(5) = 4 Or CountNumber(6) = 4 Then
+                    If CountNumber(1) >= 4 Or CountNumber(2) >= 4 Or CountNumber(3) >= 4 Or CountNumber(4) >= 4 Or CountNumber(5) >= 4 Or CountNumber(6) >= 4 Then
                         foundIt = True
                         Exit Select
                     End If
@@ -234,10 +234,10 @@ Module Init
                 End If
 
             Case 8 'Carré
-                ' Needs at least four dice set aside and one value occurring exactly four times.
+                ' Needs at least four dice set aside and one value occurring four or five times.
                 If SpelerKeuze.Length >= 4 Then
 
-                    If CountNumber(1) = 4 Or CountNumber(2) = 4 Or CountNumber(3) = 4 Or CountNumber(4) = 4 Or CountNumber(5) = 4 Or CountNumber(6) = 4 Then
+                    If CountNumber(1) >= 4 Or CountNumber(2) >= 4 Or CountNumber(3) >= 4 Or CountNumber(4) >= 4 Or CountNumber(5) >= 4 Or CountNumber(6) >= 4 Then
                         foundIt = True
                         Exit Select
                     End If
@@ -304,13 +304,15 @@ Module Init
                     End If
                     Msg = "Dit is geen Full House."
 
+                Else
+                    Msg = "Dit is geen Full House."
                 End If
 
             Case 10 'Kleine Straat
 
                 If SpelerKeuze.Length = 4 Or SpelerKeuze.Length = 5 Then
-                    ' Compares neighbouring entries, so a straight is only recognised when
-                    ' SpelerKeuze holds the set-aside values in ascending order. Four or five dice
+                    ' Compares neighbouring entries, so this check needs SpelerKeuze to hold the
+                    ' set-aside values in ascending order. Four or five dice
                     ' qualify if the first four rise by one each, e.g. 2,3,4,5 or 2,3,4,5,5.
                     If SpelerKeuze(1) = SpelerKeuze(0) + 1 And SpelerKeuze(2) = SpelerKeuze(1) + 1 And SpelerKeuze(3) = SpelerKeuze(2) + 1 Then
                         foundIt = True
@@ -323,6 +325,12 @@ Module Init
                     If SpelerKeuze(2) = SpelerKeuze(1) + 1 And SpelerKeuze(3) = SpelerKeuze(2) + 1 And SpelerKeuze(4) = SpelerKeuze(3) + 1 Then
                         foundIt = True
                     End If
+                End If
+
+                ' A value twice inside the run, e.g. 2,3,3,4,5, breaks both checks above; the counts
+                ' find the run there too: each run of four holds a 3 and a 4.
+                If CountNumber(3) > 0 And CountNumber(4) > 0 And ((CountNumber(1) > 0 And CountNumber(2) > 0) Or (CountNumber(2) > 0 And CountNumber(5) > 0) Or (CountNumber(5) > 0 And CountNumber(6) > 0)) Then
+                    foundIt = True
                 End If
 
                 If foundIt = False Then Msg = "Dit is geen Kleine Straat"

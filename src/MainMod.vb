@@ -293,7 +293,8 @@ Module MainMod
 
         End If
 
-        If Debugrun = True Then
+        ' SpelerKeuze is Nothing when no die was set aside; then there is nothing to list.
+        If Debugrun = True AndAlso IsNothing(SpelerKeuze) = False Then
             If Debugrun = True Then
                 WriteLog("[VulSpelerKeuzeArray] Gesorteerd ")
             End If

@@ -73,6 +73,25 @@ Public Class Form1Tests
         Assert.Equal("0", Scored("ButtonY", 2, 2, 2, 2, 3))
     End Sub
 
+    ''' <summary>The ToolTips that SetToolTip hooked to the control's MouseEnter.</summary>
+    Private Shared Function ToolTipsOn(control As Control) As ToolTip()
+        Dim events = CType(GetType(ComponentModel.Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(control), ComponentModel.EventHandlerList)
+        Dim key = GetType(Control).GetField("MouseEnterEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Return events(key).GetInvocationList().Select(Function(handler) handler.Target).OfType(Of ToolTip)().Distinct().ToArray()
+    End Function
+
+    <Fact>
+    Sub ScoreTipShowsTheRollsPointsOnOneToolTip()
+        Dim form = Rolled(New Form1(), 5, 5, 5, 5, 1)
+        Raise(form.Button4K, "OnMouseHover")
+        Assert.Equal("21", ToolTipsOn(form.Button4K)(0).GetToolTip(form.Button4K))
+        Rolled(form, 5, 5, 1, 2, 3)
+        Raise(form.Button4K, "OnMouseHover")
+        Dim tips = ToolTipsOn(form.Button4K)
+        Assert.Single(tips)
+        Assert.Equal("0", tips(0).GetToolTip(form.Button4K))
+    End Sub
+
     <Fact>
     Sub FiveOfAKindOnAUsedFaceIsAJoker()
         For Each pair In {({"Button4K", "20"}), ({"ButtonFull", "25"}), ({"ButtonSm", "30"}), ({"ButtonLg", "40"})}

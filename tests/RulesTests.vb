@@ -40,6 +40,8 @@ Public Class RulesTests
         Assert.True(Valid("07-Three of a Kind", 5, 5, 5, 5, 1))
         Assert.False(Valid("07-Three of a Kind", 2, 2))
         Assert.False(Valid("07-Three of a Kind", 2, 2, 3, 3, 4))
+        Assert.True(Valid("07-Three of a Kind", 6, 6, 6, 6, 6))
+        Assert.True(Valid("08-Carré", 6, 6, 6, 6, 6))
         Assert.True(Valid("08-Carré", 4, 4, 4, 4))
         Assert.False(Valid("08-Carré", 4, 4, 4))
         Assert.False(Valid("08-Carré", 4, 4, 4, 1, 1))
