@@ -150,11 +150,11 @@ Partial Public Class Form1
         ' Rnd() returns a value from 0 up to but not including 1, so Int(Rnd() * 6) is 0 to 5 and
         ' the die is 1 to 6. For example, Rnd() = 0.73 gives Int(4.38) + 1 = 5. A held die keeps
         ' its value from the previous roll.
-        If hold1.Visible = False Then a = CInt(Int(Rnd() * 6) + 1)
-        If hold2.Visible = False Then b = CInt(Int(Rnd() * 6) + 1)
-        If hold3.Visible = False Then c = CInt(Int(Rnd() * 6) + 1)
-        If hold4.Visible = False Then d = CInt(Int(Rnd() * 6) + 1)
-        If hold5.Visible = False Then f = CInt(Int(Rnd() * 6) + 1)
+        If hold1.Visible = False Then die1value = CInt(Int(Rnd() * 6) + 1)
+        If hold2.Visible = False Then die2value = CInt(Int(Rnd() * 6) + 1)
+        If hold3.Visible = False Then die3value = CInt(Int(Rnd() * 6) + 1)
+        If hold4.Visible = False Then die4value = CInt(Int(Rnd() * 6) + 1)
+        If hold5.Visible = False Then die5value = CInt(Int(Rnd() * 6) + 1)
         ' The face counts are rebuilt from all five values on every roll, held dice included, so
         ' after each roll the six counts add up to five.
         ones.Text = 0
@@ -163,7 +163,7 @@ Partial Public Class Form1
         fours.Text = 0
         fives.Text = 0
         sixes.Text = 0
-        Select Case a
+        Select Case die1value
             Case 1
                 ones.Text = Val(ones.Text) + 1
                 die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
@@ -183,7 +183,7 @@ Partial Public Class Form1
                 sixes.Text = Val(sixes.Text) + 1
                 die1.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
         End Select
-        Select Case b
+        Select Case die2value
             Case 1
                 ones.Text = Val(ones.Text) + 1
                 die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
@@ -203,7 +203,7 @@ Partial Public Class Form1
                 sixes.Text = Val(sixes.Text) + 1
                 die2.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
         End Select
-        Select Case c
+        Select Case die3value
             Case 1
                 ones.Text = Val(ones.Text) + 1
                 die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
@@ -223,7 +223,7 @@ Partial Public Class Form1
                 sixes.Text = Val(sixes.Text) + 1
                 die3.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
         End Select
-        Select Case d
+        Select Case die4value
             Case 1
                 ones.Text = Val(ones.Text) + 1
                 die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
@@ -243,7 +243,7 @@ Partial Public Class Form1
                 sixes.Text = Val(sixes.Text) + 1
                 die4.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_six.bmp")
         End Select
-        Select Case f
+        Select Case die5value
             Case 1
                 ones.Text = Val(ones.Text) + 1
                 die5.Image = Image.FromFile("C:\Program Files\Yahtzee\Image\dice_one.bmp")
@@ -273,16 +273,16 @@ Partial Public Class Form1
         GroupBox2.Enabled = True
         ' The bonus button is enabled only when all five values are equal and LabelY shows 50.
         ' This line never disables it.
-        If a = b And b = c And c = d And d = f And LabelY.Text = 50 Then ButtonBonusY.Enabled = True
+        If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value And LabelY.Text = 50 Then ButtonBonusY.Enabled = True
         ' The roll sound plays only when the Sound menu item is checked. A file failure at load
         ' unchecks it.
         If SoundToolStripMenuItem.Checked Then My.Computer.Audio.Play("C:\Program Files\Yahtzee\Sound\dice_roll.wav")
     End Sub
 
     Private Sub die1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles die1.Click
-        ' Before the first roll a to f are still 0, which matches no Case in Roll_Click. Holding a
-        ' die then would leave it uncounted and its picture unchanged. Once the third roll is
-        ' taken, holds can no longer be toggled.
+        ' Before the first roll the die values are still 0, which matches no Case in Roll_Click.
+        ' Holding a die then would leave it uncounted and its picture unchanged. Once the third
+        ' roll is taken, holds can no longer be toggled.
         If rolledYet And rollnum < 3 Then
             ' Roll_Click reads this marker's visibility as the die's hold state. A visible marker
             ' keeps the value on the next roll.
@@ -358,7 +358,7 @@ Partial Public Class Form1
     ''' straights, as their tooltips show.
     ''' </summary>
     Private Function Joker() As Boolean
-        Return a = b And b = c And c = d And d = f And a >= 1 And a <= 6 AndAlso GroupBox1.Controls("Button" & a).Enabled = False
+        Return die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value And die1value >= 1 And die1value <= 6 AndAlso GroupBox1.Controls("Button" & die1value).Enabled = False
     End Function
 
     ''' <summary>
@@ -452,7 +452,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonY.Click
-        If a = b And b = c And c = d And d = f Then Score(ButtonY, LabelY, 50) Else Score(ButtonY, LabelY, 0)
+        If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value Then Score(ButtonY, LabelY, 50) Else Score(ButtonY, LabelY, 0)
     End Sub
 
     Private Sub ButtonBonusY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBonusY.Click
@@ -472,11 +472,11 @@ Partial Public Class Form1
         For Each category As Button In Categories()
             category.Enabled = True
         Next
-        a = 0
-        b = 0
-        c = 0
-        d = 0
-        f = 0
+        die1value = 0
+        die2value = 0
+        die3value = 0
+        die4value = 0
+        die5value = 0
         EndTurn()
         Minute.Text = "00"
         Second.Text = "00"

@@ -53,20 +53,20 @@ Partial Public Class Form1
             ToolTipBut4K.ReshowDelay = 200
             ' Zero is set first, so any case below that matches nothing still shows 0.
             ToolTipBut4K.SetToolTip(Button4K, 0)
-            ' With a, b, c, d and f all equal, the score still counts if the button numbered like
+            ' With all five die values equal, the score still counts if the button numbered like
             ' that value is disabled.
-            If a = b And b = c And c = d And d = f Then
-                If a = 1 And Button1.Enabled = False Then
+            If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value Then
+                If die1value = 1 And Button1.Enabled = False Then
                     ToolTipBut4K.SetToolTip(Button4K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
-                ElseIf a = 2 And Button2.Enabled = False Then
+                ElseIf die1value = 2 And Button2.Enabled = False Then
                     ToolTipBut4K.SetToolTip(Button4K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
-                ElseIf a = 3 And Button3.Enabled = False Then
+                ElseIf die1value = 3 And Button3.Enabled = False Then
                     ToolTipBut4K.SetToolTip(Button4K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
-                ElseIf a = 4 And Button4.Enabled = False Then
+                ElseIf die1value = 4 And Button4.Enabled = False Then
                     ToolTipBut4K.SetToolTip(Button4K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
-                ElseIf a = 5 And Button5.Enabled = False Then
+                ElseIf die1value = 5 And Button5.Enabled = False Then
                     ToolTipBut4K.SetToolTip(Button4K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
-                ElseIf a = 6 And Button6.Enabled = False Then
+                ElseIf die1value = 6 And Button6.Enabled = False Then
                     ToolTipBut4K.SetToolTip(Button4K, (Val(ones.Text) + (Val(twos.Text) * 2) + (Val(threes.Text) * 3) + (Val(fours.Text) * 4) + (Val(fives.Text) * 5) + (Val(sixes.Text) * 6)))
                 Else
                     ToolTipBut4K.SetToolTip(Button4K, 0)
@@ -133,18 +133,18 @@ Partial Public Class Form1
             ToolTipButFull.InitialDelay = 200
             ToolTipButFull.ReshowDelay = 200
             ToolTipButFull.SetToolTip(ButtonFull, 0)
-            If a = b And b = c And c = d And d = f Then
-                If a = 1 And Button1.Enabled = False Then
+            If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value Then
+                If die1value = 1 And Button1.Enabled = False Then
                     ToolTipButFull.SetToolTip(ButtonFull, 25)
-                ElseIf a = 2 And Button2.Enabled = False Then
+                ElseIf die1value = 2 And Button2.Enabled = False Then
                     ToolTipButFull.SetToolTip(ButtonFull, 25)
-                ElseIf a = 3 And Button3.Enabled = False Then
+                ElseIf die1value = 3 And Button3.Enabled = False Then
                     ToolTipButFull.SetToolTip(ButtonFull, 25)
-                ElseIf a = 4 And Button4.Enabled = False Then
+                ElseIf die1value = 4 And Button4.Enabled = False Then
                     ToolTipButFull.SetToolTip(ButtonFull, 25)
-                ElseIf a = 5 And Button5.Enabled = False Then
+                ElseIf die1value = 5 And Button5.Enabled = False Then
                     ToolTipButFull.SetToolTip(ButtonFull, 25)
-                ElseIf a = 6 And Button6.Enabled = False Then
+                ElseIf die1value = 6 And Button6.Enabled = False Then
                     ToolTipButFull.SetToolTip(ButtonFull, 25)
                 Else
                     ToolTipButFull.SetToolTip(ButtonFull, 0)
@@ -181,18 +181,18 @@ Partial Public Class Form1
             ToolTipButSm.ReshowDelay = 200
             ' Zero is set first, so any case below that matches nothing still shows 0.
             ToolTipButSm.SetToolTip(ButtonSm, 0.ToString)
-            If a = b And b = c And c = d And d = f Then
-                If a = 1 And Button1.Enabled = False Then
+            If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value Then
+                If die1value = 1 And Button1.Enabled = False Then
                     ToolTipButSm.SetToolTip(ButtonSm, 30.ToString)
-                ElseIf a = 2 And Button2.Enabled = False Then
+                ElseIf die1value = 2 And Button2.Enabled = False Then
                     ToolTipButSm.SetToolTip(ButtonSm, 30.ToString)
-                ElseIf a = 3 And Button3.Enabled = False Then
+                ElseIf die1value = 3 And Button3.Enabled = False Then
                     ToolTipButSm.SetToolTip(ButtonSm, 30.ToString)
-                ElseIf a = 4 And Button4.Enabled = False Then
+                ElseIf die1value = 4 And Button4.Enabled = False Then
                     ToolTipButSm.SetToolTip(ButtonSm, 30.ToString)
-                ElseIf a = 5 And Button5.Enabled = False Then
+                ElseIf die1value = 5 And Button5.Enabled = False Then
                     ToolTipButSm.SetToolTip(ButtonSm, 30.ToString)
-                ElseIf a = 6 And Button6.Enabled = False Then
+                ElseIf die1value = 6 And Button6.Enabled = False Then
                     ToolTipButSm.SetToolTip(ButtonSm, 30.ToString)
                 Else
                     ToolTipButSm.SetToolTip(ButtonSm, 0.ToString)
@@ -226,18 +226,18 @@ Partial Public Class Form1
             ToolTipButLg.ReshowDelay = 200
             ' Zero is set first, so any case below that matches nothing still shows 0.
             ToolTipButLg.SetToolTip(ButtonLg, 0.ToString)
-            If a = b And b = c And c = d And d = f Then
-                If a = 1 And Button1.Enabled = False Then
+            If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value Then
+                If die1value = 1 And Button1.Enabled = False Then
                     ToolTipButLg.SetToolTip(ButtonLg, 40.ToString)
-                ElseIf a = 2 And Button2.Enabled = False Then
+                ElseIf die1value = 2 And Button2.Enabled = False Then
                     ToolTipButLg.SetToolTip(ButtonLg, 40.ToString)
-                ElseIf a = 3 And Button3.Enabled = False Then
+                ElseIf die1value = 3 And Button3.Enabled = False Then
                     ToolTipButLg.SetToolTip(ButtonLg, 40.ToString)
-                ElseIf a = 4 And Button4.Enabled = False Then
+                ElseIf die1value = 4 And Button4.Enabled = False Then
                     ToolTipButLg.SetToolTip(ButtonLg, 40.ToString)
-                ElseIf a = 5 And Button5.Enabled = False Then
+                ElseIf die1value = 5 And Button5.Enabled = False Then
                     ToolTipButLg.SetToolTip(ButtonLg, 40.ToString)
-                ElseIf a = 6 And Button6.Enabled = False Then
+                ElseIf die1value = 6 And Button6.Enabled = False Then
                     ToolTipButLg.SetToolTip(ButtonLg, 40.ToString)
                 Else
                     ToolTipButLg.SetToolTip(ButtonLg, 0.ToString)
@@ -248,11 +248,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This pays 50 whenever a, b, c, d and f are equal, regardless of any button state.
+    ''' This pays 50 whenever all five die values are equal, regardless of any button state.
     ''' </summary>
     Private Sub ButtonY_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonY.MouseHover
         Static ToolTipButY As New System.Windows.Forms.ToolTip
-        If a = b And b = c And c = d And d = f Then
+        If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value Then
             ToolTipButY.AutoPopDelay = 5000
             ToolTipButY.InitialDelay = 200
             ToolTipButY.ReshowDelay = 200
@@ -267,12 +267,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The 100 is shown only when a, b, c, d and f are equal and LabelY reads 50. In every other
-    ''' case no text is set, so the tip keeps the text of an earlier hover, if any.
+    ''' The 100 is shown only when all five die values are equal and LabelY reads 50. In every
+    ''' other case no text is set, so the tip keeps the text of an earlier hover, if any.
     ''' </summary>
     Private Sub ButtonBonusY_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonBonusY.MouseHover
         Static ToolTipButBonusY As New System.Windows.Forms.ToolTip
-        If a = b And b = c And c = d And d = f Then
+        If die1value = die2value And die2value = die3value And die3value = die4value And die4value = die5value Then
             ' The text is converted to a number for this comparison under Option Strict off.
             If LabelY.Text = 50 Then
                 ToolTipButBonusY.AutoPopDelay = 5000

@@ -96,7 +96,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim rollnum As Integer
     Dim rolledYet As Boolean
-    Dim a, b, c, d, f As Integer
+    Dim die1value, die2value, die3value, die4value, die5value As Integer
 
     ''' <summary>
     ''' InitializeComponent must run first, because every WithEvents control field stays Nothing

@@ -6,14 +6,14 @@ Public Class Form1Tests
         Return GetType(Form1).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
     End Function
 
-    ''' <summary>Sets the dice a, b, c, d, f and the counts as Roll_Click leaves them.</summary>
+    ''' <summary>Sets the five die values and the counts as Roll_Click leaves them.</summary>
     Private Shared Function Rolled(form As Form1, ParamArray dice As Integer()) As Form1
         Dim counts = {form.ones, form.twos, form.threes, form.fours, form.fives, form.sixes}
         For Each count In counts
             count.Text = "0"
         Next
         For i As Integer = 0 To 4
-            Field(form, "abcdf"(i)).SetValue(form, dice(i))
+            Field(form, "die" & (i + 1) & "value").SetValue(form, dice(i))
             counts(dice(i) - 1).Text = Val(counts(dice(i) - 1).Text) + 1
         Next
         Field(form, "rollnum").SetValue(form, 1)
@@ -152,7 +152,7 @@ Public Class Form1Tests
         Assert.Equal("0", form.GrandTotal.Text)
         Assert.Equal("0", form.twos.Text)
         Assert.False(form.GroupBox2.Enabled)
-        Assert.Equal(0, Field(form, "a").GetValue(form))
+        Assert.Equal(0, Field(form, "die1value").GetValue(form))
         Assert.Equal("", form.count.Text)
         Assert.Equal("00", form.Minute.Text)
         Assert.True(form.Timer1.Enabled)
@@ -171,12 +171,12 @@ Public Class Form1Tests
         Click(form.die1)
         Click(form.die3)
         Assert.True(form.hold1.Visible)
-        Dim first = Field(form, "a").GetValue(form)
-        Dim third = Field(form, "c").GetValue(form)
+        Dim first = Field(form, "die1value").GetValue(form)
+        Dim third = Field(form, "die3value").GetValue(form)
         For rollNumber As Integer = 2 To 3
             Click(form.Roll)
-            Assert.Equal(first, Field(form, "a").GetValue(form))
-            Assert.Equal(third, Field(form, "c").GetValue(form))
+            Assert.Equal(first, Field(form, "die1value").GetValue(form))
+            Assert.Equal(third, Field(form, "die3value").GetValue(form))
         Next
         Assert.Equal(5, {form.ones, form.twos, form.threes, form.fours, form.fives, form.sixes}.Sum(Function(l) CInt(l.Text)))
         Assert.False(form.Roll.Enabled)
