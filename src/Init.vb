@@ -53,10 +53,10 @@ Module Init
 
         GameStage = "Idle"
 
-        MainFrm.pb_cast.Image = Graphics.pb_cast_disabled.Image
+        MainFrm.pb_cast.Image = graphics.pb_cast_disabled.Image
         MainFrm.pb_cast.Enabled = False
 
-        MainFrm.pb_noteer.Image = Graphics.pb_noteer_disabled.Image
+        MainFrm.pb_noteer.Image = graphics.pb_noteer_disabled.Image
         MainFrm.pb_noteer.Enabled = False
 
         ' DoEvents lets the disabled images repaint before the stop button is switched off.
@@ -468,7 +468,7 @@ Module Init
         Waiting4Dice = True
 
         MainFrm.pb_cast.Enabled = True
-        MainFrm.pb_cast.Image = Graphics.pb_cast_enabled.Image
+        MainFrm.pb_cast.Image = graphics.pb_cast_enabled.Image
         MainFrm.pb_cast.Select()
 
         MeldStatus("Ronde " & Speelronde.ToString & " van " & NumberOfRounds.ToString)
@@ -490,33 +490,33 @@ Module Init
         ' example 0.999 gives 5, plus 1 makes 6. Randomize reseeds from the system timer before
         ' each die.
         Nr = CInt(Math.Floor(6 * Rnd())) + 1   'Nummer gaat van 1 tot 6
-        pb = TryCast(Graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
+        pb = TryCast(graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
         MainFrm.die1.Image = pb.Image
         ' The die's value is kept in Tag as a string. The image is copied from the matching
-        ' pb_dice_1 to pb_dice_6 on Graphics.
+        ' pb_dice_1 to pb_dice_6 on graphics.
         MainFrm.die1.Tag = Nr.ToString
 
         Randomize()
         Nr = CInt(Math.Floor(6 * Rnd())) + 1   'Nummer gaat van 1 tot 6
-        pb = TryCast(Graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
+        pb = TryCast(graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
         MainFrm.die2.Image = pb.Image
         MainFrm.die2.Tag = Nr.ToString
 
         Randomize()
         Nr = CInt(Math.Floor(6 * Rnd())) + 1   'Nummer gaat van 1 tot 6
-        pb = TryCast(Graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
+        pb = TryCast(graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
         MainFrm.die3.Image = pb.Image
         MainFrm.die3.Tag = Nr.ToString
 
         Randomize()
         Nr = CInt(Math.Floor(6 * Rnd())) + 1   'Nummer gaat van 1 tot 6
-        pb = TryCast(Graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
+        pb = TryCast(graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
         MainFrm.die4.Image = pb.Image
         MainFrm.die4.Tag = Nr.ToString
 
         Randomize()
         Nr = CInt(Math.Floor(6 * Rnd())) + 1   'Nummer gaat van 1 tot 6
-        pb = TryCast(Graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
+        pb = TryCast(graphics.Controls("pb_dice_" & Nr.ToString), PictureBox)
         MainFrm.die5.Image = pb.Image
         MainFrm.die5.Tag = Nr.ToString
 
@@ -528,7 +528,7 @@ Module Init
     Public Sub LeegNoteerVelden()
         For rij As Integer = 1 To 5
             Dim pb As PictureBox = TryCast(MainFrm.Controls("pb_noteer_" & rij.ToString), PictureBox)
-            pb.Image = Graphics.pb_placeholder.Image
+            pb.Image = graphics.pb_placeholder.Image
             ' Tag 0 marks a set-aside slot as empty. There are five slots, one per die.
             pb.Tag = 0
         Next

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Security.AccessControl
 
 
 Partial Public Class MainFrm
@@ -248,7 +247,7 @@ Partial Public Class MainFrm
 
         Dim m_txt As String = ""
         Dim mResultKeuze As MsgBoxResult
-        Dim m_x As TextBox = Nothing
+        Dim m_scoreBox As TextBox = Nothing
         Dim m_player As String = ""
 
 
@@ -266,7 +265,7 @@ Partial Public Class MainFrm
         ' The control name is built from the round, the player letter and the first two characters
         ' of the chosen list item. For example, round 2, player b and an item starting "12" give
         ' "txt_2b_12". The name must match a TextBox on the form.
-        m_x = TryCast(Controls("txt_" & Speelronde.ToString & m_player _
+        m_scoreBox = TryCast(Controls("txt_" & Speelronde.ToString & m_player _
                        & "_" & Microsoft.VisualBasic.Left(lst_keuze.Text, 2)), TextBox)
 
         If Not ValidateSpelerKeuze(m_txt) Then
@@ -287,7 +286,7 @@ Partial Public Class MainFrm
 
         ' A leading 0 in SpelerKeuze means a scratch and records 0 whatever category was chosen.
         If SpelerKeuze(0) = 0 Then
-            m_x.Text = 0
+            m_scoreBox.Text = 0
         Else
 
             ' The sum is used only by categories 7, 8 and 13.
@@ -303,31 +302,31 @@ Partial Public Class MainFrm
                 ' Upper section scores the count of that face times the face, so three 4s in
                 ' category 4 give 12.
                 Case 1 To 6 ' aantal
-                    m_x.Text = CountNumber(m_context) * m_context
+                    m_scoreBox.Text = CountNumber(m_context) * m_context
 
                 ' These add every die in SpelerKeuze, so 5, 5, 5, 2, 1 gives 18.
                 Case 7, 8, 13 ' drie , vier van een soort en chance
-                    m_x.Text = m_somOgen ' alles bij elkaar optellen
+                    m_scoreBox.Text = m_somOgen ' alles bij elkaar optellen
 
-                Case 9 ' straat klein
-                    m_x.Text = 25
+                Case 9 ' full
+                    m_scoreBox.Text = 25
 
-                Case 10 ' straat groot
-                    m_x.Text = 30
+                Case 10 ' straat klein
+                    m_scoreBox.Text = 30
 
-                Case 11 ' full
-                    m_x.Text = 40
+                Case 11 ' straat groot
+                    m_scoreBox.Text = 40
 
                 ' The first Yahtzee scores 50 and the second turns "50" into "150". Each later one
                 ' adds 100 to what is already there, so 150 becomes 250.
                 Case 12 ' yahtzee
-                    If m_x.Text = "" Then
-                        m_x.Text = 50
+                    If m_scoreBox.Text = "" Then
+                        m_scoreBox.Text = 50
                     Else
-                        If m_x.Text = "50" Then
-                            m_x.Text = "150"
+                        If m_scoreBox.Text = "50" Then
+                            m_scoreBox.Text = "150"
                         Else
-                            m_x.Text = Int(m_x.Text) + 100
+                            m_scoreBox.Text = Int(m_scoreBox.Text) + 100
 
                         End If
                     End If
@@ -345,7 +344,7 @@ Partial Public Class MainFrm
         If RondeIsKlaar() Then
             ' On the last round the game ends and no player swap follows.
             If Speelronde = NumberOfRounds Then
-                DogameOver()
+                DoGameOver()
             Else
 
                 ' normale MsgBox meldt ruimte op het scherm
