@@ -29,7 +29,7 @@ Module MainMod
         End If
     End Sub
 
-    Public Sub DogameOver()
+    Public Sub DoGameOver()
         MsgBox("Game over")
 
         ' GameStage only becomes Idle after the message box is closed.
@@ -49,7 +49,7 @@ Module MainMod
         Dim TotaalOnderGedeelte As Integer = 0
         Dim TotalenTotaal As Integer = 0
 
-        Dim HoogteScore As Integer
+        Dim HoogsteRondeScore As Integer
         Dim HoogsteSpelScore As Integer
 
         If CurrentPlayer = 0 Then
@@ -135,7 +135,7 @@ Module MainMod
         '   total
         txtb = MainFrm.Controls("txt_" & Speelronde.ToString & Player & "_totaalGT")
         TotalenTotaal = TotaalBovengedeelte + TotaalOnderGedeelte
-        HoogteScore = My.Settings.MaxRondeScore
+        HoogsteRondeScore = My.Settings.MaxRondeScore
         HoogsteSpelScore = My.Settings.MaxScore
 
         Select Case Player
@@ -160,7 +160,7 @@ Module MainMod
         End Select
         ' The round high score is compared against the value read before either update above, so
         ' the game-score branch cannot affect this check.
-        If TotalenTotaal > HoogteScore Then
+        If TotalenTotaal > HoogsteRondeScore Then
             My.Settings.MaxRondeScore = TotalenTotaal.ToString
 
             Select Case Player
@@ -362,11 +362,11 @@ Module MainMod
     End Sub
 
     Public Sub DoMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        ' lblItem verwijst naar dezelfde positie in geheugen waar ook 'sender zich bevindt.
+        ' pbItem verwijst naar dezelfde positie in geheugen waar ook 'sender zich bevindt.
         ' 'sender' is een eigenschap van Object.
         ' door 'sender in de definitie hierboven om te zetten tot een PictureBox
         ' kunnen wij gemakkelijker bij de verschillende properties.
-        Dim lblItem As System.Windows.Forms.PictureBox = CType(sender, System.Windows.Forms.PictureBox)
+        Dim pbItem As System.Windows.Forms.PictureBox = CType(sender, System.Windows.Forms.PictureBox)
 
         ' Dice can only be picked up while a game is running and after at least one cast in this
         ' turn.
@@ -378,19 +378,19 @@ Module MainMod
             Else
                 ' a. niemand is aan het knoeien met deze icoon/pic
                 ' b. deze dobbelsteen mag gecast worden
-                If lblItem.Tag = 0 Then
+                If pbItem.Tag = 0 Then
                     DiceBeingDragged = Nothing
                     MouseIsDown = False
                 Else
                     ' normaal
                     If e.Button = System.Windows.Forms.MouseButtons.Left Then
-                        DiceBeingDragged = lblItem
+                        DiceBeingDragged = pbItem
                         MouseIsDown = True
                     ElseIf e.Button = System.Windows.Forms.MouseButtons.Right Then
                         ' Right-clicking shows die details only in a debug run.
                         If Debugrun = True Then
-                            MsgBox("Name: " & lblItem.Name & vbCrLf &
-                           "Tag :" & lblItem.Tag & vbCrLf, MsgBoxStyle.OkOnly, "Dobbelsteen Info:")
+                            MsgBox("Name: " & pbItem.Name & vbCrLf &
+                           "Tag :" & pbItem.Tag & vbCrLf, MsgBoxStyle.OkOnly, "Dobbelsteen Info:")
                         End If
                     End If
                 End If
@@ -413,7 +413,6 @@ Module MainMod
         ' ignored.
         If Left(CurrentPic.Name, 9) = "pb_noteer" And Left(CastPic.Name, 3) = "die" Then
 
-            Dim Gegoo = CInt(CurrentPic.Tag)
             CastPic.Tag = CurrentPic.Tag
             CastPic.Image = CurrentPic.Image
             CurrentPic.Tag = 0
@@ -532,9 +531,7 @@ Module MainMod
     Public Function GetErrorLineNumber(ByRef ex As Exception) As String
         Dim myLineNumber As String
 
-        Dim st As New StackTrace(True)
-
-        st = New StackTrace(ex, True)
+        Dim st As New StackTrace(ex, True)
         ' This reports the line of the frame where the exception was thrown. It is 0 when no
         ' symbol file is available.
         myLineNumber = "Error at Line: " & st.GetFrame(0).GetFileLineNumber().ToString
