@@ -312,8 +312,8 @@ Module Init
 
                 If SpelerKeuze.Length = 4 Or SpelerKeuze.Length = 5 Then
                     ' Compares neighbouring entries, so this check needs SpelerKeuze to hold the
-                    ' set-aside values in ascending order. Four or five dice
-                    ' qualify if the first four rise by one each, e.g. 2,3,4,5 or 2,3,4,5,5.
+                    ' set-aside values in ascending order. Four or five dice qualify if the first
+                    ' four rise by one each, e.g. 2,3,4,5 or 2,3,4,5,5.
                     If SpelerKeuze(1) = SpelerKeuze(0) + 1 And SpelerKeuze(2) = SpelerKeuze(1) + 1 And SpelerKeuze(3) = SpelerKeuze(2) + 1 Then
                         foundIt = True
                     End If
