@@ -6,7 +6,11 @@ Partial Public Class Form1
     ''' Aces to Sixes pay the count of their face times the face, e.g. three 4s give 12.
     ''' </summary>
     Private Sub Upper_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover, Button2.MouseHover, Button3.MouseHover, Button4.MouseHover, Button5.MouseHover, Button6.MouseHover
-        Static ToolTipButUpper As New System.Windows.Forms.ToolTip
+        ' Each button keeps its own ToolTip: a shared one would come up with its title still set by
+        ' the upper button hovered before.
+        Static ToolTipsUpper As New System.Collections.Generic.Dictionary(Of Object, System.Windows.Forms.ToolTip)
+        If Not ToolTipsUpper.ContainsKey(sender) Then ToolTipsUpper(sender) = New System.Windows.Forms.ToolTip
+        Dim ToolTipButUpper = ToolTipsUpper(sender)
         ToolTipButUpper.AutoPopDelay = 5000
         ToolTipButUpper.InitialDelay = 200
         ToolTipButUpper.ReshowDelay = 200

@@ -90,6 +90,9 @@ Public Class Form1Tests
         Dim tips = ToolTipsOn(form.Button4K)
         Assert.Single(tips)
         Assert.Equal("0", tips(0).GetToolTip(form.Button4K))
+        Raise(form.Button4, "OnMouseHover")
+        Raise(form.Button6, "OnMouseHover")
+        Assert.All(ToolTipsOn(form.Button4), Sub(tip) Assert.Equal("Score - Fours", tip.ToolTipTitle))
     End Sub
 
     <Fact>
